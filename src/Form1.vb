@@ -155,6 +155,8 @@ Public Class Form1
         ' Without clearing, InitializeComponent would add a second set of controls over the old
         ' ones.
         Me.Controls.Clear()
+        ' The clicked RESTART button held the keys; give them back to the form so the arrows steer.
+        Me.Focus()
         InitializeComponent()
         ' Rebinds road() to the new PictureBoxes from InitializeComponent and puts Speed back to
         ' 3. The designer timers start enabled, so play resumes.
