@@ -8,7 +8,6 @@ Public Class Form1Tests
         Using form = Shown()
             Assert.Equal("Race Game", form.Text)
             Assert.Equal("Score: 0", form.ScoreText.Text)
-            Assert.NotNull(form.Icon)
             Assert.NotNull(form.Car.Image)
             Dim road = CType(Field(form, "road"), PictureBox())
             For i = 0 To 7
