@@ -38,7 +38,7 @@ Public Class Form1Tests
     Sub EnemiesMoveByTheirShareOfSpeedAndRespawnAboveTheTopInTheirBand()
         Using form = Shown()
             SetField(form, "Speed", 6)
-            Dim enemies = {(form.EnemyCar1, "Enemy1Mover_Tick", 3, 0), (form.EnemyCar2, "Enemy2Mover_Tick", 6, 100), (form.EnemyCar3, "Enemy3Mover_Tick", 4, 150)}
+            Dim enemies = {(form.EnemyCar1, "Enemy1Mover_Tick", 3, 0, 50), (form.EnemyCar2, "Enemy2Mover_Tick", 6, 100, 150), (form.EnemyCar3, "Enemy3Mover_Tick", 4, 150, 190)}
             For Each enemy In enemies
                 Dim car = enemy.Item1
                 Dim top = car.Top
@@ -47,7 +47,7 @@ Public Class Form1Tests
                 car.Top = form.Height - enemy.Item3
                 Tick(form, enemy.Item2)
                 Assert.InRange(car.Top, -(150 + car.Height), -car.Height)
-                Assert.InRange(car.Left, enemy.Item4, enemy.Item4 + If(enemy.Item4 = 150, 40, 50))
+                Assert.InRange(car.Left, enemy.Item4, enemy.Item5)
             Next
         End Using
     End Sub
