@@ -153,8 +153,15 @@ Public Class Form1
         ' Also resetting the form
         score = 0
         ' Without clearing, InitializeComponent would add a second set of controls over the old
-        ' ones.
+        ' ones. The old controls and the container of the old timers are disposed, so that no
+        ' restart keeps their handles or a timer running.
+        Dim oldControls(Me.Controls.Count - 1) As Control
+        Me.Controls.CopyTo(oldControls, 0)
         Me.Controls.Clear()
+        For Each oldControl In oldControls
+            oldControl.Dispose()
+        Next
+        components.Dispose()
         ' The clicked RESTART button held the keys; give them back to the form so the arrows steer.
         Me.Focus()
         InitializeComponent()

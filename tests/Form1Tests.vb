@@ -108,9 +108,14 @@ Public Class Form1Tests
         Using form = Shown()
             Tick(form, "ScoreCounter_Tick")
             SetField(form, "Speed", 10)
+            Dim oldSign = form.GOSign
+            Dim oldRightMover = form.RightMover
+            oldRightMover.Start()
             form.EnemyCar1.Location = form.Car.Location
             Tick(form, "RoadMover_Tick")
             ClickRestart(form)
+            Assert.True(oldSign.IsDisposed)
+            Assert.False(oldRightMover.Enabled)
             Assert.Equal("Score: 0", form.ScoreText.Text)
             Assert.Equal(0, Field(form, "score"))
             Assert.Equal(3, Field(form, "Speed"))
