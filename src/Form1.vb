@@ -167,7 +167,7 @@ Public Class Form1
         InitializeComponent()
         ' Rebinds road() to the new PictureBoxes from InitializeComponent and puts Speed back to
         ' 3. The designer timers start enabled, so play resumes.
-        Form1_Load(e, e)
+        Form1_Load(sender, e)
         RestartButton.Visible = False
     End Sub
 End Class
